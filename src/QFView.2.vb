@@ -93,4 +93,15 @@ Partial Class QFView
     Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Private Const MAX_TEXT_SIZE As Integer = 500000
+    Private thisFileType As String
+    Private thisFileSize As Integer
+    Private thisLineNumber As Integer
+    Private thisLineStartsAt As Integer
+    Private thisLineLength As Short
+    Private RTBLineText As String
+    Private priorRecType As String
+    Private switchSet As Boolean
+    Private buttonName As String
+    Private fldLen As Integer
 End Class
