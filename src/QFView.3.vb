@@ -165,7 +165,7 @@ Partial Public Class QFView
                 thisLineNumber = .GetLineFromCharIndex(.SelectionStart) + 1
                 tbLineSelected.Text = thisLineNumber
 
-                thisLineStartsAt = .GetFirstCharIndexOfCurrentLine()
+                thisLineStartsAt = .GetFirstCharIndexFromLine(thisLineNumber - 1)
 
                 ' thisLineNumber is 1-based, so passing it here gives the start of the next line,
                 ' and the length includes the line break. For example, a line starting at 40 with
@@ -200,6 +200,8 @@ Partial Public Class QFView
                 ' Read_ICE, so only "R" lines use Read_MMREF.
                 Case Is = "Q", "A", "B", "E", "S", "T", "F"
                     Read_ICE(lineStart, lineLength)
+                Case Is = """"
+                    Read_QFH()
                 Case Is = "R"
                     ' priorRecType is reset before every MMREF parse, so each selected line is
                     ' parsed without state from earlier lines.

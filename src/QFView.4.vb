@@ -28,7 +28,7 @@ Partial Public Class QFView
                 FillBoxGroup(5, "Windows Ver.", 68, 13)
                 ' The original file name runs from column 81 up to the "*" marker.
                 Dim eoFileName As Int16 = InStr(81, RTBLineText, "*", vbTextCompare) - 1
-                FillBoxGroup(6, "Orig File Name", 81, eoFileName - 81)
+                FillBoxGroup(6, "Orig File Name", 81, eoFileName - 80)
 
             Case "A"
                 FillBoxGroup(1, "Submitter Rec", 1, 1)
@@ -686,7 +686,7 @@ err_FillBoxGroup:
         RichTextBox1.Font = New Font(RichTextBox1.Font.FontFamily, 12, FontStyle.Regular)
     End Sub
 
-    Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmdClose.MouseClick
+    Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         End
     End Sub
 
