@@ -40,6 +40,15 @@ Friend Module FormDriver
         Return ShowForm(New QFDataViewer.QFView)
     End Function
 
+    ''' <summary>
+    ''' Mono destroys a disposed form's window only when its thread handles the messages: a form
+    ''' left on the screen would take the keys meant for the next test's windows.
+    ''' </summary>
+    Friend Sub CloseForm(ByVal oForm As QFDataViewer.QFView)
+        oForm.Dispose()
+        Pump()
+    End Sub
+
     Friend Sub Raise(ByVal oControl As System.Windows.Forms.Control, ByVal sOnEvent As String, ByVal oArgs As System.EventArgs)
         Dim oMethod As MethodInfo = GetType(System.Windows.Forms.Control).GetMethod(sOnEvent, BindingFlags.Instance Or BindingFlags.NonPublic)
 
@@ -82,7 +91,7 @@ Friend Module FormDriver
     ''' blocks the form's thread gets closed.
     ''' </summary>
     Friend Function Closer(ByVal sTitle As String) As System.Diagnostics.Process
-        Return Xdo("search --sync --name """ & sTitle & """ key Return")
+        Return Xdo("search --sync --onlyvisible --name """ & sTitle & """ windowactivate --sync %1 key Return")
     End Function
 
     ''' <summary>

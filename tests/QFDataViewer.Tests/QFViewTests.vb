@@ -7,17 +7,21 @@ Public Class QFViewTests
     Public Sub Start_OpensTheStartupFormWithItsControls()
         Dim oForm As QFDataViewer.QFView = QFDataViewer.My.MyProject.Forms.QFView
 
-        Using ShowForm(oForm)
+        ShowForm(oForm)
+        Try
             Assert.Equal(TITLE, oForm.Text)
             Assert.Equal("Choose File", oForm.cmdBrowse.Text)
             Assert.Same(oForm.TextBox80, oForm.Controls("TextBox80"))
             Assert.NotNull(oForm.Icon)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub ShowAll_LoadsTheWholeFileAndReadsItsFirstLine()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("icesa.txt"))
 
             Assert.Equal("7", oForm.tbLinesRead.Text)
@@ -25,47 +29,53 @@ Public Class QFViewTests
             Assert.Contains("WAGES_Q1.TXT*", oForm.RichTextBox1.Text)
             Assert.Equal("1", oForm.tbLineSelected.Text)
             Assert.Equal("FEID|12-3456789|6|14|9", Row(oForm, 3))
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub ShowAll_EmptyFileBoxReportsFileError()
         Dim oCloser As System.Diagnostics.Process
+        Dim oForm As QFDataViewer.QFView = NewForm()
 
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Try
             oCloser = Closer("File Error")
             oForm.cmdShowAll.PerformClick()
 
             Assert.Equal(0, Finish(oCloser, 10000))
             Assert.Equal("", oForm.RichTextBox1.Text)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub ShowAll_CurtailsAFilePastMaxTextSize()
         Dim sPath As String = System.IO.Path.GetTempFileName()
         Dim iLine As Integer
+        Dim oForm As QFDataViewer.QFView = NewForm()
 
-        Using oWriter As New System.IO.StreamWriter(sPath)
-            For iLine = 1 To 600
-                oWriter.WriteLine("S" & New String("9"c, 999))
-            Next
-        End Using
         Try
-            Using oForm As QFDataViewer.QFView = NewForm()
-                LoadFile(oForm, sPath)
-
-                Assert.True(CInt(oForm.tbLinesRead.Text) < 600)
-                Assert.EndsWith("... File size exceeds program capacity (500,000). Input curtailed.", oForm.RichTextBox1.Text.TrimEnd())
+            Using oWriter As New System.IO.StreamWriter(sPath)
+                For iLine = 1 To 510
+                    oWriter.WriteLine("S" & New String("9"c, 999))
+                Next
             End Using
+            LoadFile(oForm, sPath)
+
+            Assert.True(CInt(oForm.tbLinesRead.Text) < 510)
+            Assert.EndsWith("... File size exceeds program capacity (500,000). Input curtailed.", oForm.RichTextBox1.Text.TrimEnd())
         Finally
+            CloseForm(oForm)
             System.IO.File.Delete(sPath)
         End Try
     End Sub
 
     <Fact>
     Public Sub ShowSummary_LeavesOutSAndRSLines()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             oForm.tbFileName.Text = DataFile("icesa.txt")
             oForm.cmdSummary.PerformClick()
             Assert.Equal("6", oForm.tbLinesRead.Text)
@@ -76,16 +86,19 @@ Public Class QFViewTests
             Assert.Equal("4", oForm.tbLinesRead.Text)
             Assert.DoesNotContain("RS48", oForm.RichTextBox1.Text)
             Assert.Contains("RT", oForm.RichTextBox1.Text)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub ChooseFile_LoadsTheFilePickedInTheDialog()
         Dim sPath As String = DataFile("mmref.txt")
         Dim oDialog As System.Diagnostics.Process
+        Dim oForm As QFDataViewer.QFView = NewForm()
 
-        Using oForm As QFDataViewer.QFView = NewForm()
-            oDialog = Xdo("search --sync --name ""^Open$"" windowactivate --sync %1 type --args 1 --delay 20 """ & sPath & """ key Return")
+        Try
+            oDialog = Xdo("search --sync --onlyvisible --name ""^Open$"" windowactivate --sync %1 type --args 1 --delay 20 """ & sPath & """ key Return")
             oForm.cmdBrowse.PerformClick()
             Pump()
 
@@ -94,12 +107,15 @@ Public Class QFViewTests
             Assert.Equal("5", oForm.tbLinesRead.Text)
             Assert.True(oForm.rbMMREF.Checked)
             Assert.Equal("Submitter Rec|RA|1|2|2", Row(oForm, 1))
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub PickLine_ShowsTheFieldsOfICESARecords()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("icesa.txt"))
 
             PickLine(oForm, 2)
@@ -125,12 +141,15 @@ Public Class QFViewTests
 
             PickLine(oForm, 7)
             Assert.Equal("Orig File Name|WAGES_Q1.TXT|81|92|12", Row(oForm, 6))
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub PickLine_ShowsTheFieldsOfMMREFRecords()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("mmref.txt"))
 
             PickLine(oForm, 1)
@@ -152,23 +171,29 @@ Public Class QFViewTests
 
             PickLine(oForm, 5)
             Assert.Equal("Total RS Recs|1|8|16|9", Row(oForm, 2))
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub PickLine_UnknownRecordSwitchesLayoutOnceThenReportsIt()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("unknown.txt"))
             PickLine(oForm, 2)
 
             Assert.True(oForm.rbMMREF.Checked)
             Assert.Equal("Invalid record type for ICESA format.", oForm.Textbox11.Text)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub PickLine_ShowsTheFieldsOfQuotedLines()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("quoted.txt"))
 
             PickLine(oForm, 1)
@@ -186,12 +211,15 @@ Public Class QFViewTests
             Assert.Equal("", oForm.TextBox1.Text & oForm.TextBox2.Text & oForm.Label2.Text)
             PickLine(oForm, 1)
             Assert.Equal("Submitter", oForm.TextBox1.Text)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub FileType_ButtonsReReadThePickedLine()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("icesa.txt"))
             PickLine(oForm, 4)
 
@@ -205,12 +233,15 @@ Public Class QFViewTests
             oForm.rbICE.Checked = True
             Pump()
             Assert.Equal("SSN|012-34-5678|10|18|9", Row(oForm, 5))
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub ClickValueBox_MarksTheFieldUntilLeft()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             LoadFile(oForm, DataFile("icesa.txt"))
             PickLine(oForm, 4)
 
@@ -225,12 +256,15 @@ Public Class QFViewTests
             PickLine(oForm, 2)
             ClickBox(oForm.TextBox1)
             Assert.StartsWith("BIGNORED", oForm.RichTextBox1.SelectedText)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
     <Fact>
     Public Sub TextSize_FontFollowsTheButton()
-        Using oForm As QFDataViewer.QFView = NewForm()
+        Dim oForm As QFDataViewer.QFView = NewForm()
+        Try
             oForm.rbTxtSize6.Checked = True
             Assert.Equal(6.0F, oForm.RichTextBox1.Font.Size)
             oForm.rbTxtSize825.Checked = True
@@ -239,7 +273,9 @@ Public Class QFViewTests
             Assert.Equal(10.0F, oForm.RichTextBox1.Font.Size)
             oForm.rbTxtSize12.Checked = True
             Assert.Equal(12.0F, oForm.RichTextBox1.Font.Size)
-        End Using
+        Finally
+            CloseForm(oForm)
+        End Try
     End Sub
 
 End Class
