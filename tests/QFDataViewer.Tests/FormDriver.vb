@@ -87,11 +87,19 @@ Friend Module FormDriver
     End Function
 
     ''' <summary>
+    ''' Runs xdotool with these arguments (names in single quotes) until it succeeds: Mono may
+    ''' replace a window just after showing it, and xdotool then fails on the window it found.
+    ''' </summary>
+    Friend Function XdoUntilDone(ByVal sArgs As String) As System.Diagnostics.Process
+        Return System.Diagnostics.Process.Start("bash", "-c ""until timeout 20 xdotool " & sArgs & "; do sleep 0.2; done""")
+    End Function
+
+    ''' <summary>
     ''' Waits for a window of that title and presses Return in it, so that a message box that
     ''' blocks the form's thread gets closed.
     ''' </summary>
     Friend Function Closer(ByVal sTitle As String) As System.Diagnostics.Process
-        Return Xdo("search --sync --onlyvisible --name """ & sTitle & """ windowactivate --sync %1 key Return")
+        Return XdoUntilDone("search --sync --onlyvisible --name '" & sTitle & "' windowactivate --sync %1 key Return")
     End Function
 
     ''' <summary>

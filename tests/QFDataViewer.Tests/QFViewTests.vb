@@ -1,6 +1,21 @@
 ''' <summary>
+''' Runs the test of a file past MAX_TEXT_SIZE first: once Mono's RichTextBox has shown a file, each
+''' later AppendText in the process lays out the whole text again, and 500,000 characters then take
+''' minutes.
+''' </summary>
+Public Class LargeFileFirst
+    Implements Xunit.v3.ITestCaseOrderer
+
+    Public Function OrderTestCases(Of TTestCase As Xunit.Sdk.ITestCase)(ByVal testCases As IReadOnlyCollection(Of TTestCase)) As IReadOnlyCollection(Of TTestCase) Implements Xunit.v3.ITestCaseOrderer.OrderTestCases
+        Return testCases.OrderBy(Function(oCase) If(oCase.TestMethodName.Contains("MaxTextSize"), 0, 1)).ToList()
+    End Function
+
+End Class
+
+''' <summary>
 ''' The form's jobs, driven in this process through its own buttons and handlers.
 ''' </summary>
+<TestCaseOrderer(GetType(LargeFileFirst))>
 Public Class QFViewTests
 
     <Fact>
@@ -98,7 +113,7 @@ Public Class QFViewTests
         Dim oForm As QFDataViewer.QFView = NewForm()
 
         Try
-            oDialog = Xdo("search --sync --onlyvisible --name ""^Open$"" windowactivate --sync %1 type --args 1 --delay 20 """ & sPath & """ key Return")
+            oDialog = XdoUntilDone("search --sync --onlyvisible --name '^Open$' windowactivate --sync %1 type --args 1 --delay 20 '" & sPath & "' key Return")
             oForm.cmdBrowse.PerformClick()
             Pump()
 
