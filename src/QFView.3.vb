@@ -108,8 +108,9 @@ Partial Public Class QFView
         lineCount = 0
 
         Try
-            ' FileMode.Open throws if the file is missing, and the Catch reports the error.
-            Using fileStream As New System.IO.FileStream(thisFile, System.IO.FileMode.Open)
+            ' FileMode.Open throws if the file is missing, and the Catch reports the error. The file
+            ' is only read, so a read-only file, or one another program is writing, still opens.
+            Using fileStream As New System.IO.FileStream(thisFile, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
                 Using fs As New System.IO.StreamReader(fileStream)
 
                     Dim inLine As String
@@ -160,6 +161,8 @@ Partial Public Class QFView
     End Sub
 
     Private Sub SelectCurrentLine()
+        Dim nextLineStartsAt As Integer
+
         With RichTextBox1
             Try
                 thisLineNumber = .GetLineFromCharIndex(.SelectionStart) + 1
@@ -169,9 +172,12 @@ Partial Public Class QFView
 
                 ' thisLineNumber is 1-based, so passing it here gives the start of the next line,
                 ' and the length includes the line break. For example, a line starting at 40 with
-                ' the next line at 62 gives 22. CShort throws for lines longer than 32767
-                ' characters, and the Catch then clears the fields.
-                thisLineLength = CShort(.GetFirstCharIndexFromLine(thisLineNumber) - thisLineStartsAt)
+                ' the next line at 62 gives 22. The last line has no next line (-1) and runs to the
+                ' end of the text. CShort throws for lines longer than 32767 characters, and the
+                ' Catch then clears the fields.
+                nextLineStartsAt = .GetFirstCharIndexFromLine(thisLineNumber)
+                If nextLineStartsAt < 0 Then nextLineStartsAt = .TextLength
+                thisLineLength = CShort(nextLineStartsAt - thisLineStartsAt)
                 .Select(thisLineStartsAt, thisLineLength)
 
                 .Focus()

@@ -87,11 +87,12 @@ Friend Module FormDriver
     End Function
 
     ''' <summary>
-    ''' Runs xdotool with these arguments (names in single quotes) until it succeeds: Mono may
-    ''' replace a window just after showing it, and xdotool then fails on the window it found.
+    ''' Runs xdotool with these arguments (names in single quotes) until it succeeds: a search fails
+    ''' on a window that Mono destroys meanwhile. The keys, if any, then go where the focus is, not
+    ''' to the window found: a window that closes on a key's press fails the key's release.
     ''' </summary>
-    Friend Function XdoUntilDone(ByVal sArgs As String) As System.Diagnostics.Process
-        Return System.Diagnostics.Process.Start("bash", "-c ""until timeout 20 xdotool " & sArgs & "; do sleep 0.2; done""")
+    Friend Function XdoUntilDone(ByVal sArgs As String, Optional ByVal sKeys As String = "") As System.Diagnostics.Process
+        Return System.Diagnostics.Process.Start("bash", "-c ""until timeout 20 xdotool " & sArgs & "; do sleep 0.2; done" & If(sKeys = "", "", "; xdotool " & sKeys) & """")
     End Function
 
     ''' <summary>
@@ -99,14 +100,16 @@ Friend Module FormDriver
     ''' blocks the form's thread gets closed.
     ''' </summary>
     Friend Function Closer(ByVal sTitle As String) As System.Diagnostics.Process
-        Return XdoUntilDone("search --sync --onlyvisible --name '" & sTitle & "' windowactivate --sync %1 key Return")
+        Return XdoUntilDone("search --sync --onlyvisible --name '" & sTitle & "' windowactivate --sync %1", "key Return")
     End Function
 
     ''' <summary>
-    ''' The exit code of a process, or -1 when it has not ended in time (it is then stopped).
+    ''' The exit code of a process, or -1 when it has not ended in time (it is then stopped, and
+    ''' so is the xdotool that its retry loop runs).
     ''' </summary>
     Friend Function Finish(ByVal oProcess As System.Diagnostics.Process, ByVal iMilliseconds As Integer) As Integer
         If oProcess.WaitForExit(iMilliseconds) Then Return oProcess.ExitCode
+        System.Diagnostics.Process.Start("sh", "-c 'kill -STOP " & oProcess.Id & "; pkill -P " & oProcess.Id & "'").WaitForExit()
         oProcess.Kill()
         Return -1
     End Function

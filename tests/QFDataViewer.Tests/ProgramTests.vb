@@ -20,7 +20,7 @@ Public Class ProgramTests
 
         oProgram = StartProgram("""" & DataFile("icesa.txt") & """")
         Try
-            Assert.Equal(0, Finish(Xdo("search --sync --onlyvisible --name """ & TITLE & """"), 30000))
+            Assert.Equal(0, Finish(XdoUntilDone("search --sync --onlyvisible --name '" & TITLE & "'"), 30000))
             System.Threading.Thread.Sleep(2000)
             Assert.NotEqual(0, Finish(Xdo("search --onlyvisible --name ""File Error"""), 10000))
         Finally
@@ -34,7 +34,7 @@ Public Class ProgramTests
 
         Try
             ' Choose File holds the focus at the start; two Tabs reach Close Program.
-            Assert.Equal(0, Finish(XdoUntilDone("search --sync --onlyvisible --name '" & TITLE & "' windowactivate --sync %1 key Tab Tab space"), 30000))
+            Assert.Equal(0, Finish(XdoUntilDone("search --sync --onlyvisible --name '" & TITLE & "' windowactivate --sync %1", "key Tab Tab space"), 30000))
             Assert.True(oProgram.WaitForExit(10000))
         Finally
             If Not oProgram.HasExited Then oProgram.Kill()

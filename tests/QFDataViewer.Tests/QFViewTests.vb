@@ -35,6 +35,7 @@ Public Class QFViewTests
 
     <Fact>
     Public Sub ShowAll_LoadsTheWholeFileAndReadsItsFirstLine()
+        Dim oCloser As System.Diagnostics.Process
         Dim oForm As QFDataViewer.QFView = NewForm()
         Try
             LoadFile(oForm, DataFile("icesa.txt"))
@@ -44,6 +45,14 @@ Public Class QFViewTests
             Assert.Contains("WAGES_Q1.TXT*", oForm.RichTextBox1.Text)
             Assert.Equal("1", oForm.tbLineSelected.Text)
             Assert.Equal("FEID|12-3456789|6|14|9", Row(oForm, 3))
+
+            ' A file that another program holds open for writing loads too.
+            oCloser = Closer("File Error")
+            Using oWriter As New System.IO.FileStream(DataFile("mmref.txt"), System.IO.FileMode.Open, System.IO.FileAccess.Write, System.IO.FileShare.Read)
+                LoadFile(oForm, DataFile("mmref.txt"))
+            End Using
+            Finish(oCloser, 0)
+            Assert.Equal("5", oForm.tbLinesRead.Text)
         Finally
             CloseForm(oForm)
         End Try
@@ -113,7 +122,7 @@ Public Class QFViewTests
         Dim oForm As QFDataViewer.QFView = NewForm()
 
         Try
-            oDialog = XdoUntilDone("search --sync --onlyvisible --name '^Open$' windowactivate --sync %1 type --args 1 --delay 20 '" & sPath & "' key Return")
+            oDialog = XdoUntilDone("search --sync --onlyvisible --name '^Open$' windowactivate --sync %1", "type --args 1 --delay 20 '" & sPath & "' key Return")
             oForm.cmdBrowse.PerformClick()
             Pump()
 
