@@ -111,12 +111,12 @@ Partial Public Class QFView
             ' FileMode.Open throws if the file is missing, and the Catch reports the error. The file
             ' is only read, so a read-only file, or one another program is writing, still opens.
             Using fileStream As New System.IO.FileStream(thisFile, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
-                Using fs As New System.IO.StreamReader(fileStream)
+                Using fileReader As New System.IO.StreamReader(fileStream)
 
                     Dim inLine As String
 
                     Do
-                        inLine = fs.ReadLine
+                        inLine = fileReader.ReadLine
 
                         If Not inLine Is Nothing Then
                             If bSummaryOnly Then
